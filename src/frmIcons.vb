@@ -41,7 +41,7 @@ Public Class frmIcons
 
     Private Sub Explorer_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Explorer.ItemActivate
         ' The relative path resolves against the current working directory.
-        Process.Start("IHicons\" & Explorer.SelectedItems(0).Text)
+        Process.Start("IHicons" & IO.Path.DirectorySeparatorChar & Explorer.SelectedItems(0).Text)
         Do
             Me.Left = Me.Left - 24
         Loop Until Me.Left <= System.Windows.Forms.Screen.PrimaryScreen.Bounds.Left - (System.Windows.Forms.Screen.PrimaryScreen.Bounds.Right - 16)

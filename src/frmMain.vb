@@ -1,9 +1,9 @@
 Public Class frmMain
 
 ''' <summary>
-''' The trailing backslash lets a bare file name from the list be appended to form a full path.
+''' The trailing separator lets a bare file name from the list be appended to form a full path.
 ''' </summary>
-Dim deskPath As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\"
+Dim deskPath As String = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & IO.Path.DirectorySeparatorChar
 ''' <summary>
 ''' Holds the byte size of a shortcut's target once it has been found.
 ''' </summary>
@@ -121,8 +121,8 @@ Dim fsize As Integer
     
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Create a folder to put the hidden icons into.
-        If Not System.IO.Directory.Exists("IHicons\") Then
-            System.IO.Directory.CreateDirectory("IHicons\")
+        If Not System.IO.Directory.Exists("IHicons" & IO.Path.DirectorySeparatorChar) Then
+            System.IO.Directory.CreateDirectory("IHicons" & IO.Path.DirectorySeparatorChar)
         End If
 
         'Clear the listbox.
@@ -130,14 +130,14 @@ Dim fsize As Integer
         'Read and populate the listbox with file names form the desktop.
         For Each myFile As String In System.IO.Directory.GetFiles(deskPath)
             ' Leaves the program's own executable off the list so it cannot be hidden.
-            If myFile.Substring(myFile.LastIndexOf("\") + 1) <> "Icon Hider.exe" Then
-                lstIcons.Items.Add(myFile.Substring(myFile.LastIndexOf("\") + 1))
+            If myFile.Substring(myFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) <> "Icon Hider.exe" Then
+                lstIcons.Items.Add(myFile.Substring(myFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1))
             End If
         Next
         'Populate the imagelist object from the form with the icons from a the IHicons folder.
-        For Each file1 As String In System.IO.Directory.GetFiles("IHicons\")
+        For Each file1 As String In System.IO.Directory.GetFiles("IHicons" & IO.Path.DirectorySeparatorChar)
             ' Each image is keyed by its file name so the icon view can refer to it by that key.
-            frmIcons.ImageList1.Images.Add(file1.Substring(file1.LastIndexOf("\") + 1), Icon.ExtractAssociatedIcon("IHicons\" & file1.Substring(file1.LastIndexOf("\") + 1)).ToBitmap)
+            frmIcons.ImageList1.Images.Add(file1.Substring(file1.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1), Icon.ExtractAssociatedIcon("IHicons" & IO.Path.DirectorySeparatorChar & file1.Substring(file1.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)).ToBitmap)
         Next
     End Sub
 
@@ -146,30 +146,30 @@ Dim fsize As Integer
         For Each so As Object In lstIcons.SelectedItems
             Dim se As String = so
             ' A file whose name is already in IHicons is skipped and stays on the desktop.
-            If IO.File.Exists("IHicons\" & se) = False Then
-                IO.File.Move(deskPath & se, "IHicons\" & se)
+            If IO.File.Exists("IHicons" & IO.Path.DirectorySeparatorChar & se) = False Then
+                IO.File.Move(deskPath & se, "IHicons" & IO.Path.DirectorySeparatorChar & se)
             End If
         Next
         lstIcons.Items.Clear()
         For Each myFile As String In System.IO.Directory.GetFiles(deskPath)
-            If myFile.Substring(myFile.LastIndexOf("\") + 1) <> "Icon Hider.exe" Then
-                lstIcons.Items.Add(myFile.Substring(myFile.LastIndexOf("\") + 1))
+            If myFile.Substring(myFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) <> "Icon Hider.exe" Then
+                lstIcons.Items.Add(myFile.Substring(myFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1))
             End If
         Next
     End Sub
 
     Private Sub btnRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
         'Move the file to the desktop.
-        For Each file As String In System.IO.Directory.GetFiles("IHicons\")
+        For Each file As String In System.IO.Directory.GetFiles("IHicons" & IO.Path.DirectorySeparatorChar)
             ' If the desktop already holds a file of the same name, Move throws and the remaining
             ' files stay hidden.
-            System.IO.File.Move(file, deskPath & file.Remove(0, file.LastIndexOf("\") + 1))
+            System.IO.File.Move(file, deskPath & file.Remove(0, file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1))
         Next
         'Clear listbox and place all the icons back on it (so it can register new icons).
         lstIcons.Items.Clear()
         For Each myFile As String In System.IO.Directory.GetFiles(deskPath)
-            If myFile.Substring(myFile.LastIndexOf("\") + 1) <> "Icon Hider.exe" Then
-                lstIcons.Items.Add(myFile.Substring(myFile.LastIndexOf("\") + 1))
+            If myFile.Substring(myFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) <> "Icon Hider.exe" Then
+                lstIcons.Items.Add(myFile.Substring(myFile.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1))
             End If
         Next
     End Sub
@@ -177,16 +177,16 @@ Dim fsize As Integer
         'Icon view shows a graphical represenation of hidden icons.
         Dim x As Integer
         'Create a folder to put the hidden icons into.
-        If Not System.IO.Directory.Exists("IHicons\") Then
-            System.IO.Directory.CreateDirectory("IHicons\")
+        If Not System.IO.Directory.Exists("IHicons" & IO.Path.DirectorySeparatorChar) Then
+            System.IO.Directory.CreateDirectory("IHicons" & IO.Path.DirectorySeparatorChar)
         End If
         'Clear the listview.
         frmIcons.Explorer.Items.Clear()
         'Show the form on which the listview is populated with icons from the IHicons folder.
         frmIcons.Show()
-        For Each file As String In System.IO.Directory.GetFiles("IHicons\")
+        For Each file As String In System.IO.Directory.GetFiles("IHicons" & IO.Path.DirectorySeparatorChar)
             ' The item text and the image key are both the file name.
-            frmIcons.Explorer.Items.Add(file.Substring(file.LastIndexOf("\") + 1).ToString, file.Substring(file.LastIndexOf("\") + 1).ToString)
+            frmIcons.Explorer.Items.Add(file.Substring(file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString, file.Substring(file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString)
             x += 1
         Next
         'Doing down here allows the functions of the form to work.
