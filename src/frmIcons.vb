@@ -41,7 +41,12 @@ Public Class frmIcons
 
     Private Sub Explorer_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Explorer.ItemActivate
         ' The relative path resolves against the current working directory.
-        Process.Start("IHicons" & IO.Path.DirectorySeparatorChar & Explorer.SelectedItems(0).Text)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono's shell execute never hands a plain file on to the desktop's opener, so it is named here.
+            Process.Start("xdg-open", """IHicons" & IO.Path.DirectorySeparatorChar & Explorer.SelectedItems(0).Text & """")
+        Else
+            Process.Start("IHicons" & IO.Path.DirectorySeparatorChar & Explorer.SelectedItems(0).Text)
+        End If
         Do
             Me.Left = Me.Left - 24
         Loop Until Me.Left <= System.Windows.Forms.Screen.PrimaryScreen.Bounds.Left - (System.Windows.Forms.Screen.PrimaryScreen.Bounds.Right - 16)
