@@ -7,7 +7,7 @@ Dim deskPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Des
 ''' <summary>
 ''' Holds the byte size of a shortcut's target once it has been found.
 ''' </summary>
-Dim fsize As Integer
+Dim fsize As Long
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         'Closes the program.
@@ -15,13 +15,13 @@ Dim fsize As Integer
     End Sub
   
     Private Sub lstIcons_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstIcons.SelectedIndexChanged
-        Dim numBytes As Integer
+        Dim numBytes As Long
         lblInfo.Text = ""
         ' Clearing the selection leaves the label empty and reads no file.
         If lstIcons.SelectedItem Is Nothing Then Exit Sub
         'Info on the selected item is displayed.
         lblInfo.Image = Icon.ExtractAssociatedIcon(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem)).ToBitmap
-        Dim objFileIn As New System.IO.FileStream(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem), System.IO.FileMode.Open)
+        Dim objFileIn As New System.IO.FileStream(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem), System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
         Dim FilePath = deskPath & lstIcons.GetItemText(lstIcons.SelectedItem)
 
         If FilePath.EndsWith(".lnk") Then
@@ -82,7 +82,7 @@ Dim fsize As Integer
             ' If the extracted path cannot be opened, the size shown is that of the .lnk file
             ' itself.
             Try
-                Dim objFileIn2 As New IO.FileStream(str, IO.FileMode.Open)
+                Dim objFileIn2 As New IO.FileStream(str, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
                 fsize = (objFileIn2.Length)
                 objFileIn2.Close()
 
@@ -95,7 +95,7 @@ Dim fsize As Integer
                 ' The access time is that of the desktop item, not the shortcut's target.
                 lblInfo.Text &= IO.File.GetLastAccessTime(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem))
             Catch ex As Exception
-                Dim objFileIn2 As New IO.FileStream(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem), IO.FileMode.Open)
+                Dim objFileIn2 As New IO.FileStream(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem), IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
                 numBytes = (objFileIn2.Length)
                 objFileIn2.Close()
 
@@ -107,7 +107,7 @@ Dim fsize As Integer
             End Try
         Else
             If Not FilePath.EndsWith(".lnk") Then
-                Dim filesize = CInt(objFileIn.Length())
+                Dim filesize = objFileIn.Length()
                 objFileIn.Close()
                 lblInfo.Text &= IO.Path.GetFileNameWithoutExtension(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem))
                 lblInfo.Text &= vbNewLine & vbNewLine

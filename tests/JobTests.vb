@@ -48,24 +48,34 @@ Public Class JobTests
     End Sub
 
     <Fact> Public Sub J2_ItemInfoShowsAndClearedSelectionEmptiesIt()
-        Dim main = Shown()
-        main.lstIcons.SelectedItem = "data.bin"
-        Assert.Equal("data" & vbNewLine & vbNewLine & "2 kb" & vbNewLine & vbNewLine & File.GetLastAccessTime(Path.Combine(desk, "data.bin")), main.lblInfo.Text)
-        Assert.NotNull(main.lblInfo.Image)
-        main.lstIcons.ClearSelected()
-        Assert.Equal("", main.lblInfo.Text)
+        ' big.iso is over 2 GB, and another program holds it open for writing.
+        Using held As New FileStream(Path.Combine(desk, "big.iso"), FileMode.Create, FileAccess.Write, FileShare.Read)
+            held.SetLength(3000000000L)
+            Dim main = Shown()
+            main.lstIcons.SelectedItem = "data.bin"
+            Assert.Equal("data" & vbNewLine & vbNewLine & "2 kb" & vbNewLine & vbNewLine & File.GetLastAccessTime(Path.Combine(desk, "data.bin")), main.lblInfo.Text)
+            Assert.NotNull(main.lblInfo.Image)
+            main.lstIcons.ClearSelected()
+            Assert.Equal("", main.lblInfo.Text)
+            main.lstIcons.SelectedItem = "big.iso"
+            Assert.Contains(vbNewLine & "3000000 kb" & vbNewLine, main.lblInfo.Text)
+        End Using
     End Sub
 
     <Fact> Public Sub LnkShowsItsTargetsSizeElseItsOwn()
-        File.WriteAllBytes(Path.Combine(root, "C:\Apps\tool.exe"), New Byte(4999) {})
         File.WriteAllText(Path.Combine(desk, "tool.lnk"), New String("L"c, 1600) & "C:\Apps\tool.exe" & vbNullChar)
         File.WriteAllText(Path.Combine(desk, "gone.lnk"), New String("L"c, 3600) & "C:\Gone\gone.exe" & vbNullChar)
         Dim main = Shown()
-        main.lstIcons.SelectedItem = "tool.lnk"
-        Assert.Contains(vbNewLine & "5 kb" & vbNewLine, main.lblInfo.Text)
-        main.lstIcons.ClearSelected()
-        main.lstIcons.SelectedItem = "gone.lnk"
-        Assert.Contains(vbNewLine & "4 kb" & vbNewLine, main.lblInfo.Text)
+        ' Elsewhere the target, over 2 GB, is held open for writing, and the shortcut for reading.
+        Using target As New FileStream(Path.Combine(root, "C:\Apps\tool.exe"), FileMode.Create, FileAccess.Write, FileShare.Read),
+              lnk As New FileStream(Path.Combine(desk, "gone.lnk"), FileMode.Open, FileAccess.Read, FileShare.Read)
+            target.SetLength(3000000000L)
+            main.lstIcons.SelectedItem = "tool.lnk"
+            Assert.Contains(vbNewLine & "3000000 kb" & vbNewLine, main.lblInfo.Text)
+            main.lstIcons.ClearSelected()
+            main.lstIcons.SelectedItem = "gone.lnk"
+            Assert.Contains(vbNewLine & "4 kb" & vbNewLine, main.lblInfo.Text)
+        End Using
     End Sub
 
     <Fact> Public Sub J3_SelectAllSelectsEveryItem()
