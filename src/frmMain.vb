@@ -161,9 +161,10 @@ Dim fsize As Long
     Private Sub btnRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestore.Click
         'Move the file to the desktop.
         For Each file As String In System.IO.Directory.GetFiles("IHicons" & IO.Path.DirectorySeparatorChar)
-            ' If the desktop already holds a file of the same name, Move throws and the remaining
-            ' files stay hidden.
-            System.IO.File.Move(file, deskPath & file.Remove(0, file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1))
+            ' A file whose name is already on the desktop is skipped and stays hidden.
+            If IO.File.Exists(deskPath & file.Remove(0, file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1)) = False Then
+                System.IO.File.Move(file, deskPath & file.Remove(0, file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1))
+            End If
         Next
         'Clear listbox and place all the icons back on it (so it can register new icons).
         lstIcons.Items.Clear()

@@ -94,10 +94,12 @@ Public Class JobTests
         Assert.Equal({"a.txt"}, Listed(main))
     End Sub
 
-    <Fact> Public Sub J5_RestoreAllBringsEveryHiddenFileBack()
+    <Fact> Public Sub J5_RestoreAllBringsBackEveryHiddenFileNotOnTheDesktop()
+        File.WriteAllText(Path.Combine(hidden, "a.txt"), "older")
         Dim main = Shown()
         main.btnRestore.PerformClick()
-        Assert.Empty(Directory.GetFiles(hidden))
+        Assert.Equal({Path.Combine("IHicons", "a.txt")}, Directory.GetFiles("IHicons"))
+        Assert.Equal("a", File.ReadAllText(Path.Combine(desk, "a.txt")))
         Assert.Equal({"a.txt", "c.txt", "data.bin"}, Listed(main))
     End Sub
 
