@@ -39,7 +39,7 @@ Public Class frmIcons
         Explorer.Width = Me.Width - 15
     End Sub
 
-    Private Sub Explorer_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Explorer.ItemActivate
+    Private Sub Explorer_ItemActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Explorer.ItemActivate
         ' The relative path resolves against the current working directory.
         If Environment.OSVersion.Platform = PlatformID.Unix Then
             ' Mono's shell execute never hands a plain file on to the desktop's opener, so it is named here.
