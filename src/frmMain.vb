@@ -38,51 +38,49 @@ Dim fsize As Long
             Dim r As System.IO.StreamReader
             r = New System.IO.StreamReader("took.txt")
 
-            Dim str As String = ""
-            Dim str2 As String = ""
-            Dim str3 As String = ""
+            Dim targetPath As String = ""
+            Dim linkText As String = ""
 
             Dim i As String
             ' Only characters in these categories are kept, so the text can be scanned for a path.
             For Each i In r.ReadToEnd
                 If Char.IsLetterOrDigit(i) Or Char.IsPunctuation(i) Or Char.IsWhiteSpace(i) Or _
                 Char.IsSymbol(i) Or Char.IsControl(i) Then
-                    str3 &= i
+                    linkText &= i
                 End If
             Next
             ' Finds the first "C:\" followed by a letter or digit. Only targets on drive C are
             ' found this way.
             Dim idx As Integer = 0
             Do
-                If str3(idx) = "C" Then
-                    If str3(idx + 1) = ":" Then
-                        If str3(idx + 2) = "\" Then
-                            If Char.IsLetterOrDigit(str3(idx + 3)) = True Then
+                If linkText(idx) = "C" Then
+                    If linkText(idx + 1) = ":" Then
+                        If linkText(idx + 2) = "\" Then
+                            If Char.IsLetterOrDigit(linkText(idx + 3)) = True Then
                                 Exit Do
                             End If
                         End If
                     End If
                 End If
                 idx += 1
-            Loop Until idx = str3.Length
+            Loop Until idx = linkText.Length
             ' Copies characters from that point until the text ends with ".exe". For example,
             ' "C:\Apps\tool.exe" followed by other bytes yields "C:\Apps\tool.exe". Running past
             ' the end throws, and the catch ends the loop.
             Do
                 Try
-                    str2 &= str3(idx)
+                    targetPath &= linkText(idx)
                     idx += 1
                 Catch ex As Exception
                     Exit Do
                 End Try
-            Loop Until str2.EndsWith(".exe") = True
+            Loop Until targetPath.EndsWith(".exe") = True
 
-            str = str2
             r.Close()
             ' If the extracted path cannot be opened, the size shown is that of the .lnk file
             ' itself.
             Try
-                Dim objFileIn2 As New IO.FileStream(str, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+                Dim objFileIn2 As New IO.FileStream(targetPath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
                 fsize = (objFileIn2.Length)
                 objFileIn2.Close()
 
