@@ -41,7 +41,7 @@ Dim fsize As Long
             Dim targetPath As String = ""
             Dim linkText As String = ""
 
-            Dim i As String
+            Dim i As Char
             ' Only characters in these categories are kept, so the text can be scanned for a path.
             For Each i In r.ReadToEnd
                 If Char.IsLetterOrDigit(i) Or Char.IsPunctuation(i) Or Char.IsWhiteSpace(i) Or _
@@ -81,7 +81,7 @@ Dim fsize As Long
             ' itself.
             Try
                 Dim objFileIn2 As New IO.FileStream(targetPath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
-                fsize = (objFileIn2.Length)
+                fsize = objFileIn2.Length
                 objFileIn2.Close()
 
                 lblInfo.Text &= IO.Path.GetFileNameWithoutExtension(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem))
@@ -94,7 +94,7 @@ Dim fsize As Long
                 lblInfo.Text &= IO.File.GetLastAccessTime(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem))
             Catch ex As Exception
                 Dim objFileIn2 As New IO.FileStream(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem), IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
-                numBytes = (objFileIn2.Length)
+                numBytes = objFileIn2.Length
                 objFileIn2.Close()
 
                 lblInfo.Text &= IO.Path.GetFileNameWithoutExtension(deskPath & lstIcons.GetItemText(lstIcons.SelectedItem))
