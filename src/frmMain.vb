@@ -174,7 +174,6 @@ Dim fsize As Long
     End Sub
     Private Sub btnHiddenIcons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHiddenIcons.Click
         'Icon view shows a graphical represenation of hidden icons.
-        Dim x As Integer
         'Create a folder to put the hidden icons into.
         If Not System.IO.Directory.Exists("IHicons" & IO.Path.DirectorySeparatorChar) Then
             System.IO.Directory.CreateDirectory("IHicons" & IO.Path.DirectorySeparatorChar)
@@ -185,8 +184,7 @@ Dim fsize As Long
         frmIcons.Show()
         For Each file As String In System.IO.Directory.GetFiles("IHicons" & IO.Path.DirectorySeparatorChar)
             ' The item text and the image key are both the file name.
-            frmIcons.Explorer.Items.Add(file.Substring(file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString, file.Substring(file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1).ToString)
-            x += 1
+            frmIcons.Explorer.Items.Add(file.Substring(file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1), file.Substring(file.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1))
         Next
         'Doing down here allows the functions of the form to work.
         Me.Hide()
