@@ -141,11 +141,11 @@ Dim fsize As Long
 
     Private Sub btnHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHide.Click
         'Move selected items into the IHicons directory and populate the listbox (so it reflects only visible icons).
-        For Each so As Object In lstIcons.SelectedItems
-            Dim se As String = so
+        For Each selected As Object In lstIcons.SelectedItems
+            Dim fileName As String = selected
             ' A file whose name is already in IHicons is skipped and stays on the desktop.
-            If IO.File.Exists("IHicons" & IO.Path.DirectorySeparatorChar & se) = False Then
-                IO.File.Move(deskPath & se, "IHicons" & IO.Path.DirectorySeparatorChar & se)
+            If IO.File.Exists("IHicons" & IO.Path.DirectorySeparatorChar & fileName) = False Then
+                IO.File.Move(deskPath & fileName, "IHicons" & IO.Path.DirectorySeparatorChar & fileName)
             End If
         Next
         lstIcons.Items.Clear()
