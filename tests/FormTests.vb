@@ -2,7 +2,7 @@
 ''' Drives the forms as the program joins them (My.Forms), on a desktop folder and a working folder
 ''' made for each test.
 ''' </summary>
-Public Class JobTests
+Public Class FormTests
     Implements IDisposable
 
     ReadOnly root As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -37,7 +37,7 @@ Public Class JobTests
         Return main.lstIcons.Items.Cast(Of String).OrderBy(Function(s) s).ToArray()
     End Function
 
-    <Fact> Public Sub J1_StartListsDesktopButItselfAndLoadsHiddenIcons()
+    <Fact> Public Sub StartListsDesktopButItselfAndLoadsHiddenIcons()
         Directory.Delete(hidden, True)
         Assert.Equal({"a.txt", "data.bin"}, Listed(Shown()))
         Assert.True(Directory.Exists(hidden))
@@ -47,7 +47,7 @@ Public Class JobTests
         Assert.True(MyProject.Forms.frmIcons.ImageList1.Images.ContainsKey("c.txt"))
     End Sub
 
-    <Fact> Public Sub J2_ItemInfoShowsAndClearedSelectionEmptiesIt()
+    <Fact> Public Sub ItemInfoShowsAndClearedSelectionEmptiesIt()
         ' big.iso is over 2 GB, and another program holds it open for writing.
         Using held As New FileStream(Path.Combine(desk, "big.iso"), FileMode.Create, FileAccess.Write, FileShare.Read)
             held.SetLength(3000000000L)
@@ -78,13 +78,13 @@ Public Class JobTests
         End Using
     End Sub
 
-    <Fact> Public Sub J3_SelectAllSelectsEveryItem()
+    <Fact> Public Sub SelectAllSelectsEveryItem()
         Dim main = Shown()
         main.btnSelectAll.PerformClick()
         Assert.Equal(2, main.lstIcons.SelectedItems.Count)
     End Sub
 
-    <Fact> Public Sub J4_HideMovesSelectedAndSkipsANameAlreadyHidden()
+    <Fact> Public Sub HideMovesSelectedAndSkipsANameAlreadyHidden()
         File.WriteAllText(Path.Combine(hidden, "a.txt"), "older")
         Dim main = Shown()
         main.btnSelectAll.PerformClick()
@@ -94,7 +94,7 @@ Public Class JobTests
         Assert.Equal({"a.txt"}, Listed(main))
     End Sub
 
-    <Fact> Public Sub J5_RestoreAllBringsBackEveryHiddenFileNotOnTheDesktop()
+    <Fact> Public Sub RestoreAllBringsBackEveryHiddenFileNotOnTheDesktop()
         File.WriteAllText(Path.Combine(hidden, "a.txt"), "older")
         Dim main = Shown()
         main.btnRestore.PerformClick()
@@ -103,7 +103,7 @@ Public Class JobTests
         Assert.Equal({"a.txt", "c.txt", "data.bin"}, Listed(main))
     End Sub
 
-    <Fact> Public Sub J6_IconViewListsHiddenFilesAndHidesMainWindow()
+    <Fact> Public Sub IconViewListsHiddenFilesAndHidesMainWindow()
         Dim main = Shown()
         main.btnHiddenIcons.PerformClick()
         Dim icons = MyProject.Forms.frmIcons
@@ -112,7 +112,7 @@ Public Class JobTests
         Assert.Equal("c.txt", icons.Explorer.Items.Cast(Of ListViewItem).Single().Text)
     End Sub
 
-    <Fact> Public Sub J7_PanelSlidesOutAndBackIn()
+    <Fact> Public Sub PanelSlidesOutAndBackIn()
         Shown().btnHiddenIcons.PerformClick()
         Dim icons = MyProject.Forms.frmIcons
         icons.btnHide.PerformClick()
@@ -121,7 +121,7 @@ Public Class JobTests
         Assert.Equal(Screen.PrimaryScreen.Bounds.Left + 16, icons.Right)
     End Sub
 
-    <Fact> Public Sub J8_OpeningAHiddenItemCallsTheOpenerAndSlidesIn()
+    <Fact> Public Sub OpeningAHiddenItemCallsTheOpenerAndSlidesIn()
         File.WriteAllText(Path.Combine(root, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > opened.tmp && mv opened.tmp opened" & vbLf)
         Process.Start("chmod", "+x xdg-open").WaitForExit()
         Environment.SetEnvironmentVariable("PATH", root & ":" & Environment.GetEnvironmentVariable("PATH"))
@@ -138,7 +138,7 @@ Public Class JobTests
         Assert.Equal("IHicons/c.txt" & vbLf, File.ReadAllText("opened"))
     End Sub
 
-    <Fact> Public Sub J9_LeavingIconViewShowsMainWindowAgain()
+    <Fact> Public Sub LeavingIconViewShowsMainWindowAgain()
         Dim main = Shown()
         main.btnHiddenIcons.PerformClick()
         MyProject.Forms.frmIcons.btnClose.PerformClick()
@@ -146,7 +146,7 @@ Public Class JobTests
         Assert.False(MyProject.Forms.frmIcons.Visible)
     End Sub
 
-    <Fact> Public Sub J10_HelpShowsTheTextOfEachTopic()
+    <Fact> Public Sub HelpShowsTheTextOfEachTopic()
         Shown().btnHelp.PerformClick()
         Dim help = MyProject.Forms.frmHelp
         Dim seen As New List(Of String)
@@ -158,7 +158,7 @@ Public Class JobTests
         Next
     End Sub
 
-    <Fact> Public Sub J11_CloseEndsTheMainWindow()
+    <Fact> Public Sub CloseEndsTheMainWindow()
         Dim main = Shown()
         main.btnClose.PerformClick()
         Assert.True(main.IsDisposed)
